@@ -1,0 +1,3 @@
+Public NotInheritable Class AboutBox2
+
+End Class
