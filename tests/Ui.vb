@@ -23,6 +23,8 @@ Friend Module Ui
                 Finally
                     closer.Dispose()
                     Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
+                    Directory.SetCurrentDirectory(Path.GetTempPath())
+                    Directory.Delete(folder, True)
                 End Try
             End Sub)
         thread.IsBackground = True
@@ -30,6 +32,15 @@ Friend Module Ui
         thread.Start()
         Assert.True(thread.Join(60000), "the steps did not end within a minute")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Lets the thread's message loop run for a while, so that its timers tick.</summary>
+    Sub Wait(milliseconds As Integer)
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do While watch.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
     End Sub
 
 End Module
