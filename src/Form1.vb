@@ -19,9 +19,9 @@ Public Class Form1
     Dim TX3
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Only Application.Exit closes the form. Any other close just hides it, so the process
-        ' keeps running in the tray.
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then
+        ' A close by the user just hides the form, so the process keeps running in the tray. Any
+        ' other close, such as Application.Exit or Windows shutting down, closes it.
+        If e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
             Me.Visible = False
         End If
@@ -583,7 +583,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        ' Clipboard.SetText throws when TextBox1 is empty.
+        ' Clipboard.SetText throws on an empty string, so an empty TextBox1 copies nothing.
+        If TextBox1.Text = "" Then Exit Sub
         Clipboard.SetText(TextBox1.Text)
         MessageBox.Show("クリップボードに追跡番号がコピーされました。")
 

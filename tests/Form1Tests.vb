@@ -81,6 +81,10 @@ Public Class Form1Tests
         Ui.Run(
             Sub()
                 Dim main = Shown()
+                main.RadioButton2.PerformClick()
+                Lookup(main, "", main.Button3)
+                main.Button7.PerformClick()
+                Assert.Equal(Yamato, Clipboard.GetText())
                 Lookup(main, "444", main.Button3)
                 main.Button7.PerformClick()
                 Assert.Equal("444", Clipboard.GetText())
@@ -135,6 +139,9 @@ Public Class Form1Tests
                 Assert.False(main.IsDisposed)
                 main.開くToolStripMenuItem.PerformClick()
                 Assert.True(main.Visible)
+                Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {shutdown})
+                Assert.False(shutdown.Cancel)
             End Sub)
     End Sub
 
