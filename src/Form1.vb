@@ -211,10 +211,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this runs on RadioButton4 changes and only recreates the default
-    ''' config.txt when it is missing.
+    ''' A second handler of RadioButton4 changes. It only recreates the default config.txt when it
+    ''' is missing.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged
+    Private Sub RadioButton4_CheckedChanged_CreateConfig(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged
         Dim File As String = "config.txt"
         Dim sw As System.IO.StreamWriter
 
@@ -417,7 +417,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim File As String = "config.txt"
         Dim sr As System.IO.StreamReader
         Dim sw As System.IO.StreamWriter
@@ -531,7 +531,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripTextBox6_Click_1(sender As Object, e As EventArgs) Handles ToolStripTextBox6.Click
+    Private Sub ToolStripTextBox6_Click(sender As Object, e As EventArgs) Handles ToolStripTextBox6.Click
         Me.MinimumSize = New System.Drawing.Size(500, 300)
         Me.MaximumSize = New System.Drawing.Size(500, 300)
 
